@@ -40,7 +40,7 @@ Partial Class SpeakingClock
         Me.ClockDisplay.Font = New System.Drawing.Font("Microsoft Sans Serif", 72.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClockDisplay.Location = New System.Drawing.Point(41, 20)
         Me.ClockDisplay.Name = "ClockDisplay"
-        Me.ClockDisplay.Size = New System.Drawing.Size(454, 103)
+        Me.ClockDisplay.Size = New System.Drawing.Size(488, 112)
         Me.ClockDisplay.TabIndex = 0
         Me.ClockDisplay.Text = "00:00:00"
         Me.ClockDisplay.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
