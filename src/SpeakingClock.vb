@@ -31,12 +31,12 @@ Public Class SpeakingClock
 
         AmPm.Text = "am"
         ' Hour runs 0 to 23, so 12 to 23 is pm.
-        If Val(nowHour > 11) Then
+        If nowHour > 11 Then
             AmPm.Text = "pm"
         End If
 
-        If Val(nowHour > 12) Then
-            nowHour = Str(Val(nowHour) - 12)
+        If nowHour > 12 Then
+            nowHour = nowHour - 12
         End If
 
 
@@ -52,20 +52,20 @@ Public Class SpeakingClock
 
 
         ' Midnight hour 0 is spoken and shown as 12.
-        If nowHour = "0" Then nowHour = "12"
+        If nowHour = 0 Then nowHour = 12
 
-        If nowHour = "1" Then nowtimetothehoursound = "It_will_be_1"
-        If nowHour = "2" Then nowtimetothehoursound = "It_will_be_2"
-        If nowHour = "3" Then nowtimetothehoursound = "It_will_be_3"
-        If nowHour = "4" Then nowtimetothehoursound = "It_will_be_4"
-        If nowHour = "5" Then nowtimetothehoursound = "It_will_be_5"
-        If nowHour = "6" Then nowtimetothehoursound = "It_will_be_6"
-        If nowHour = "7" Then nowtimetothehoursound = "It_will_be_7"
-        If nowHour = "8" Then nowtimetothehoursound = "It_will_be_8"
-        If nowHour = "9" Then nowtimetothehoursound = "It_will_be_9"
-        If nowHour = "10" Then nowtimetothehoursound = "It_will_be_10"
-        If nowHour = "11" Then nowtimetothehoursound = "It_will_be_11"
-        If nowHour = "12" Then nowtimetothehoursound = "It_will_be_12"
+        If nowHour = 1 Then nowtimetothehoursound = "It_will_be_1"
+        If nowHour = 2 Then nowtimetothehoursound = "It_will_be_2"
+        If nowHour = 3 Then nowtimetothehoursound = "It_will_be_3"
+        If nowHour = 4 Then nowtimetothehoursound = "It_will_be_4"
+        If nowHour = 5 Then nowtimetothehoursound = "It_will_be_5"
+        If nowHour = 6 Then nowtimetothehoursound = "It_will_be_6"
+        If nowHour = 7 Then nowtimetothehoursound = "It_will_be_7"
+        If nowHour = 8 Then nowtimetothehoursound = "It_will_be_8"
+        If nowHour = 9 Then nowtimetothehoursound = "It_will_be_9"
+        If nowHour = 10 Then nowtimetothehoursound = "It_will_be_10"
+        If nowHour = 11 Then nowtimetothehoursound = "It_will_be_11"
+        If nowHour = 12 Then nowtimetothehoursound = "It_will_be_12"
 
 
         ' Minute 5 gives the resource name "_05".
@@ -80,12 +80,12 @@ Public Class SpeakingClock
         Dim nowSecondAfter As String
         nowSecondAfter = ""
         'secondAfter
-        If nowSecondBefore = "0" Then nowSecondAfter = "Precisely"
-        If nowSecondBefore = "10" Then nowSecondAfter = "and_10_seconds"
-        If nowSecondBefore = "20" Then nowSecondAfter = "and_20_seconds"
-        If nowSecondBefore = "30" Then nowSecondAfter = "and_30_seconds"
-        If nowSecondBefore = "40" Then nowSecondAfter = "and_40_seconds"
-        If nowSecondBefore = "50" Then nowSecondAfter = "and_50_seconds"
+        If nowSecondBefore = 0 Then nowSecondAfter = "Precisely"
+        If nowSecondBefore = 10 Then nowSecondAfter = "and_10_seconds"
+        If nowSecondBefore = 20 Then nowSecondAfter = "and_20_seconds"
+        If nowSecondBefore = 30 Then nowSecondAfter = "and_30_seconds"
+        If nowSecondBefore = 40 Then nowSecondAfter = "and_40_seconds"
+        If nowSecondBefore = 50 Then nowSecondAfter = "and_50_seconds"
 
         'pips
         Dim nowtimepips As String
