@@ -41,12 +41,10 @@ Public Class SpeakingClock
 
 
         'hour
-        Dim nowtimehoursound As String
-        nowtimehoursound = "At_the_third_stroke"
-
-        'minutes
         Dim nowtimetothehoursound As String
         nowtimetothehoursound = ""
+
+        'minutes
         Dim nowtimeminutesound As String
         nowtimeminutesound = ""
 
@@ -87,27 +85,21 @@ Public Class SpeakingClock
         If nowSecondBefore = 40 Then nowSecondAfter = "and_40_seconds"
         If nowSecondBefore = 50 Then nowSecondAfter = "and_50_seconds"
 
-        'pips
-        Dim nowtimepips As String
-        nowtimepips = "Two_pips"
-        Dim nowtimeonepip As String
-        nowtimeonepip = "One_pip"
-
         ' Speaks only when the current second is a multiple of ten; every other tick does nothing.
         ' Each spoken second plus 14 rounds down to ten more, e.g. 10:05:30 is announced as
         ' 10:05:40.
         If Int(Second(TimeOfDay) / 10) * 10 = Second(TimeOfDay) Then
 
-            My.Computer.Audio.Play(My.Resources.ResourceManager.GetObject(nowtimehoursound), AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.ResourceManager.GetObject("At_the_third_stroke"), AudioPlayMode.WaitToComplete)
             My.Computer.Audio.Play(My.Resources.ResourceManager.GetObject(nowtimetothehoursound), AudioPlayMode.WaitToComplete)
             My.Computer.Audio.Play(My.Resources.ResourceManager.GetObject(nowtimeminutesound), AudioPlayMode.WaitToComplete)
             My.Computer.Audio.Play(My.Resources.ResourceManager.GetObject(nowSecondAfter), AudioPlayMode.WaitToComplete)
-            My.Computer.Audio.Play(My.Resources.ResourceManager.GetObject(nowtimepips), AudioPlayMode.WaitToComplete)
+            My.Computer.Audio.Play(My.Resources.ResourceManager.GetObject("Two_pips"), AudioPlayMode.WaitToComplete)
 
             'Display
             ClockDisplay.Text = Format(nowHour, "##") & ":" & Format(nowMinute, "0#") & ":" & Format(nowSecondBefore, "0#")
             ' The last pip plays in the background so the timer restarts on time.
-            My.Computer.Audio.Play(My.Resources.ResourceManager.GetObject(nowtimeonepip), AudioPlayMode.Background)
+            My.Computer.Audio.Play(My.Resources.ResourceManager.GetObject("One_pip"), AudioPlayMode.Background)
 
         End If
 
